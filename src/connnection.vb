@@ -22,6 +22,7 @@ Public MustInherit Class connnection
             cnn.Close()
             Return True
         Catch ex As Exception
+            cnn.Close()
             Return False
         End Try
     End Function
