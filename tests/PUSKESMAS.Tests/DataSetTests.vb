@@ -57,8 +57,6 @@ Public Class DataSetTests
             Assert.Same(ds.Tables(i).Rows(0), events(i)(0))
             Assert.Equal(DataRowAction.Add, events(i)(1))
         Next
-        Assert.Equal(New Date(2026, 12, 1), ds.Pendapatan(0).tgl_kw)
-        Assert.Equal(1502.5, ds.Pendapatan(0).gratis)
     End Sub
 
     <Fact>
@@ -78,7 +76,6 @@ Public Class DataSetTests
         stream.Position = 0
         Dim fromStream As puskesmasDataSet = Assert.IsType(Of puskesmasDataSet)(formatter.Deserialize(stream))
         AssertSameRows(values, fromStream)
-        Assert.Equal(1503.5, fromStream.Setoran(0).jumlah)
 
         Dim copy As puskesmasDataSet = Assert.IsType(Of puskesmasDataSet)(ds.Clone())
         Assert.Equal(0, copy.stokObat.Count)

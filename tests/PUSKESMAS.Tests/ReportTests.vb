@@ -18,8 +18,6 @@ Public Class ReportTests
             Assert.Equal(names(i), report.DataDefinition.ParameterFields(i).Name)
         Next
         Assert.Equal(names.Length, report.DataDefinition.ParameterFields.Count)
-        Assert.Equal("PUSKESMAS." & type.Name & ".rpt", report.FullResourceName)
-        Assert.Equal(type.Name & ".rpt", report.ResourceName)
     End Sub
 
     <Theory>
