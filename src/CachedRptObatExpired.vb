@@ -47,7 +47,6 @@ Public Class CachedRptObatExpired
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As Global.CrystalDecisions.Shared.RequestContext) As String Implements Global.CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
         ' Returning Nothing supplies no custom cache key for any request.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 End Class

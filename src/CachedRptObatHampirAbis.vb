@@ -47,8 +47,7 @@ Public Class CachedRptObatHampirAbis
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As Global.CrystalDecisions.Shared.RequestContext) As String Implements Global.CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
         ' Nothing means no custom cache key is given for any request.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
     
 End Class

@@ -50,7 +50,6 @@ Public Class CachedRptPasienBaru
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As Global.CrystalDecisions.Shared.RequestContext) As String Implements Global.CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
         ' No custom key is supplied, whatever the request holds.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 End Class

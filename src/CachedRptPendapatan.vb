@@ -47,7 +47,6 @@ Public Class CachedRptPendapatan
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As Global.CrystalDecisions.Shared.RequestContext) As String Implements Global.CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
         ' Returning Nothing gives no custom cache key.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 End Class
